@@ -25,16 +25,19 @@ Public Class addcountry
         addSQL = "INSERT INTO tblCountries (Country)VALUES(?)"
 
         result = MsgBox("Add this Country?", vbYesNo Or vbExclamation)
-        If result = vbYes Then
-            conn.Open()
-            add = New OleDbCommand(addSQL, conn)
-            ' OLE DB binds ? by position, so the name given here is ignored.
-            add.Parameters.AddWithValue("?", txtNewcountry.Text)
-            add.ExecuteNonQuery()
-            MsgBox("Country Added")
-        Else
-        End If
-        conn.Close()
+        Try
+            If result = vbYes Then
+                conn.Open()
+                add = New OleDbCommand(addSQL, conn)
+                ' OLE DB binds ? by position, so the name given here is ignored.
+                add.Parameters.AddWithValue("?", txtNewcountry.Text)
+                add.ExecuteNonQuery()
+                MsgBox("Country Added")
+            Else
+            End If
+        Finally
+            conn.Close()
+        End Try
         Me.Close()
     End Sub
 

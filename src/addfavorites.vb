@@ -24,16 +24,19 @@ Public Class addfavorites
         addSQL = "INSERT INTO tblfavorites (Favorites)VALUES(?)"
 
         result = MsgBox("Add this Favorite?", vbYesNo Or vbExclamation)
-        If result = vbYes Then
-            conn.Open()
-            add = New OleDbCommand(addSQL, conn)
-            ' Parameters bind by position, so only the order of the ? markers matters.
-            add.Parameters.AddWithValue("?", txtNewfavorite.Text)
-            add.ExecuteNonQuery()
-            MsgBox("Favorite Added")
-        Else
-        End If
-        conn.Close()
+        Try
+            If result = vbYes Then
+                conn.Open()
+                add = New OleDbCommand(addSQL, conn)
+                ' Parameters bind by position, so only the order of the ? markers matters.
+                add.Parameters.AddWithValue("?", txtNewfavorite.Text)
+                add.ExecuteNonQuery()
+                MsgBox("Favorite Added")
+            Else
+            End If
+        Finally
+            conn.Close()
+        End Try
         Me.Close()
     End Sub
 

@@ -25,16 +25,19 @@ Public Class addgenere
         addSQL = "INSERT INTO tblGenere (Genere)VALUES(?)"
 
         result = MsgBox("Add this Genere?", vbYesNo Or vbExclamation)
-        If result = vbYes Then
-            conn.Open()
-            add = New OleDbCommand(addSQL, conn)
-            add.Parameters.AddWithValue("?", txtNewGenere.Text)
-            add.ExecuteNonQuery()
-            MsgBox("Genere Added")
-        Else
-        End If
-        ' On No the connection was never opened, and closing it then does nothing.
-        conn.Close()
+        Try
+            If result = vbYes Then
+                conn.Open()
+                add = New OleDbCommand(addSQL, conn)
+                add.Parameters.AddWithValue("?", txtNewGenere.Text)
+                add.ExecuteNonQuery()
+                MsgBox("Genere Added")
+            Else
+            End If
+        Finally
+            ' On No the connection was never opened, and closing it then does nothing.
+            conn.Close()
+        End Try
         Me.Close()
     End Sub
 
