@@ -43,10 +43,7 @@ Public Class addfavorites
     Private Sub btnNewfavorite_MouseEnter(ByVal sender As Object, ByVal e As System.EventArgs) Handles btnNewfavorite.MouseEnter
         btnNewfavorite.BackColor = System.Drawing.Color.Red
     End Sub
-    ''' <summary>
-    ''' The Handles clause, not the method name, ties this to btnNewfavorite.
-    ''' </summary>
-    Private Sub btnNewcountry_MouseLeave(ByVal sender As Object, ByVal e As System.EventArgs) Handles btnNewfavorite.MouseLeave
+    Private Sub btnNewfavorite_MouseLeave(ByVal sender As Object, ByVal e As System.EventArgs) Handles btnNewfavorite.MouseLeave
         btnNewfavorite.BackColor = System.Drawing.Color.LightSeaGreen
     End Sub
 
