@@ -16,7 +16,6 @@ Public Class addcountry
     Private Sub btnNewcountry_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnNewcountry.Click
         Dim conn As OleDbConnection
         Dim add As OleDbCommand
-        Dim da As OleDbDataAdapter
         Dim addSQL As String
         Dim result As Integer
         ' The relative path resolves against the current working directory, and Jet 4.0 loads only

@@ -16,7 +16,6 @@ Public Class addfavorites
     Private Sub btnNewfavorite_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnNewfavorite.Click
         Dim conn As OleDbConnection
         Dim add As OleDbCommand
-        Dim da As OleDbDataAdapter
         Dim addSQL As String
         Dim result As Integer
         ' The path is relative to the current working directory.

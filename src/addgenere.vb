@@ -16,7 +16,6 @@ Public Class addgenere
     Private Sub btnNewGenere_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnNewGenere.Click
         Dim conn As OleDbConnection
         Dim add As OleDbCommand
-        Dim da As OleDbDataAdapter
         Dim addSQL As String
         Dim result As Integer
         ' The path is relative to the current working directory, and the Jet 4.0 provider needs a

@@ -57,8 +57,4 @@ Namespace System.Data.OleDb
         End Sub
     End Class
 
-    ' Declared by the forms, never used.
-    Public Class OleDbDataAdapter
-    End Class
-
 End Namespace
